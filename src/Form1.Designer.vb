@@ -28,6 +28,8 @@ Partial Class Form1
         Me.OpenBALFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveBALFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.OpenBALDecryptedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
@@ -185,7 +187,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenBALFileToolStripMenuItem, Me.SaveBALFileToolStripMenuItem, Me.ToolStripSeparator1})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenBALFileToolStripMenuItem, Me.SaveBALFileToolStripMenuItem, Me.ToolStripSeparator1, Me.OpenBALDecryptedToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -207,6 +209,19 @@ Partial Class Form1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(149, 6)
+        '
+        'OpenBALDecryptedToolStripMenuItem
+        '
+        Me.OpenBALDecryptedToolStripMenuItem.Name = "OpenBALDecryptedToolStripMenuItem"
+        Me.OpenBALDecryptedToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
+        Me.OpenBALDecryptedToolStripMenuItem.Text = "Open Decrypted BAL File"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Enabled = False
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(212, 22)
+        Me.ToolStripMenuItem1.Text = "Save Decrypted BAL File"
         '
         'StatusStrip1
         '
@@ -1461,6 +1476,8 @@ Partial Class Form1
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OpenBALDecryptedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetMaxStatsAndPositionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

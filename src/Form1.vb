@@ -207,6 +207,7 @@ Public Class Form1
         ' point.
         TabControl1.Enabled = True
         SaveBALFileToolStripMenuItem.Enabled = True
+        ToolStripMenuItem1.Enabled = True
         EditToolStripMenuItem.Enabled = True
         ' Releases the temp file before it is read again on save.
         brs.Close() 'Close for security reasons
@@ -247,7 +248,7 @@ Public Class Form1
     End Sub
 
     'Files -> Open Decrypted BAL File
-    Private Sub OpenBALDecryptedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenBALDecryptedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenBALDecryptedToolStripMenuItem.Click
         Dim open As OpenFileDialog = New OpenFileDialog
         open.Filter = "bin|*.bin|AllFiles|*.*"
         If open.ShowDialog() = DialogResult.OK Then 'If the user select a file and press OK button.
@@ -263,7 +264,7 @@ Public Class Form1
     End Sub
 
     'Files -> Save Decrypted BAL File
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' Writes the temp file back unencrypted, matching the decrypted-open path.
         SaveFile() 'Save stats to the file
         Dim bytes() As Byte = IO.File.ReadAllBytes(tempfilename)
