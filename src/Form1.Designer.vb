@@ -1123,7 +1123,7 @@ Partial Class Form1
         '
         Me.ComboBox_RGPOS.Enabled = False
         Me.ComboBox_RGPOS.FormattingEnabled = True
-        Me.ComboBox_RGPOS.Items.AddRange(New Object() {"GK", "SWP", "CB", "RB", "LB", "DMF", "CMF", "RMF", "LMF", "AMF", "LWF", "RMF", "SS", "CF"})
+        Me.ComboBox_RGPOS.Items.AddRange(New Object() {"GK", "SWP", "CB", "RB", "LB", "DMF", "CMF", "RMF", "LMF", "AMF", "LWF", "RWF", "SS", "CF"})
         Me.ComboBox_RGPOS.Location = New System.Drawing.Point(123, 223)
         Me.ComboBox_RGPOS.Name = "ComboBox_RGPOS"
         Me.ComboBox_RGPOS.Size = New System.Drawing.Size(48, 21)

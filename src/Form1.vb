@@ -61,156 +61,160 @@ Public Class Form1
         End If
         'load 99+ stats
         Dim brs As New BinaryReader(System.IO.File.OpenRead(filename)) 'Start reading stats from the file
-        'Read Techinque Attributes
-        brs.BaseStream.Seek(Player.Offsets_TEC_Defence, SeekOrigin.Begin)
-        Dim Tec_Defence As Byte = brs.ReadByte
-        If Tec_Defence > 99 Then
-            NumericUpDown_TEC_Defence.Value = Tec_Defence - 128
-        Else : NumericUpDown_TEC_Defence.Value = Tec_Defence
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_HeaderAcc, SeekOrigin.Begin)
-        Dim Tec_HeadAcc As Byte = brs.ReadByte
-        If Tec_HeadAcc > 99 Then
-            NumericUpDown_TEC_HeaderAcc.Value = Tec_HeadAcc - 128
-        Else : NumericUpDown_TEC_HeaderAcc.Value = Tec_HeadAcc
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_DribbleAcc, SeekOrigin.Begin)
-        Dim Tec_DriAcc As Byte = brs.ReadByte
-        If Tec_DriAcc > 99 Then
-            NumericUpDown_TEC_DribbleAcc.Value = Tec_DriAcc - 128
-        Else : NumericUpDown_TEC_DribbleAcc.Value = Tec_DriAcc
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_ShortPassAcc, SeekOrigin.Begin)
-        Dim Tec_ShortPassAcc As Byte = brs.ReadByte
-        If Tec_ShortPassAcc > 99 Then
-            NumericUpDown_TEC_ShortPassAcc.Value = Tec_ShortPassAcc - 128
-        Else : NumericUpDown_TEC_ShortPassAcc.Value = Tec_ShortPassAcc
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_ShortPassSpd, SeekOrigin.Begin)
-        Dim Tec_ShortPassSpd As Byte = brs.ReadByte
-        If Tec_ShortPassSpd > 99 Then
-            NumericUpDown_TEC_ShortPassSpd.Value = Tec_ShortPassSpd - 128
-        Else : NumericUpDown_TEC_ShortPassSpd.Value = Tec_ShortPassSpd
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_LongPassAcc, SeekOrigin.Begin)
-        Dim Tec_LongPassAcc As Byte = brs.ReadByte
-        If Tec_LongPassAcc > 99 Then
-            NumericUpDown_TEC_LongPassAcc.Value = Tec_LongPassAcc - 128
-        Else : NumericUpDown_TEC_LongPassAcc.Value = Tec_LongPassAcc
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_LongPassSpd, SeekOrigin.Begin)
-        Dim Tec_LongPassSpd As Byte = brs.ReadByte
-        If Tec_LongPassSpd > 99 Then
-            NumericUpDown_TEC_LongPassSpd.Value = Tec_LongPassSpd - 128
-        Else : NumericUpDown_TEC_LongPassSpd.Value = Tec_LongPassSpd
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_ShotAcc, SeekOrigin.Begin)
-        Dim Tec_ShotAcc As Byte = brs.ReadByte
-        If Tec_ShotAcc > 99 Then
-            NumericUpDown_TEC_ShotAcc.Value = Tec_ShotAcc - 128
-        Else : NumericUpDown_TEC_ShotAcc.Value = Tec_ShotAcc
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_PlaceKicking, SeekOrigin.Begin)
-        Dim Tec_PlaceKicking As Byte = brs.ReadByte
-        If Tec_PlaceKicking > 99 Then
-            NumericUpDown_TEC_PlaceKicking.Value = Tec_PlaceKicking - 128
-        Else : NumericUpDown_TEC_PlaceKicking.Value = Tec_PlaceKicking
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_Swerve, SeekOrigin.Begin)
-        Dim Tec_Swerve As Byte = brs.ReadByte
-        If Tec_Swerve > 99 Then
-            NumericUpDown_TEC_Swerve.Value = Tec_Swerve - 128
-        Else : NumericUpDown_TEC_Swerve.Value = Tec_Swerve
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_BallControl, SeekOrigin.Begin)
-        Dim Tec_BallCtrl As Byte = brs.ReadByte
-        If Tec_BallCtrl > 99 Then
-            NumericUpDown_TEC_BallCtrl.Value = Tec_BallCtrl - 128
-        Else : NumericUpDown_TEC_BallCtrl.Value = Tec_BallCtrl
-        End If
-        brs.BaseStream.Seek(Player.Offsets_TEC_GKSkills, SeekOrigin.Begin)
-        Dim Tec_GKSkills As Byte = brs.ReadByte
-        If Tec_GKSkills > 99 Then
-            NumericUpDown_TEC_GKSkills.Value = Tec_GKSkills - 128
-        Else : NumericUpDown_TEC_GKSkills.Value = Tec_GKSkills
-        End If
-        'Read Speed
-        brs.BaseStream.Seek(Player.Offsets_SPD_Response, SeekOrigin.Begin)
-        Dim SPD_Respons As Byte = brs.ReadByte
-        If SPD_Respons > 99 Then
-            NumericUpDown_SPD_Respons.Value = SPD_Respons - 128
-        Else : NumericUpDown_SPD_Respons.Value = SPD_Respons
-        End If
-        brs.BaseStream.Seek(Player.Offsets_SPD_Expower, SeekOrigin.Begin)
-        Dim SPD_Expower As Byte = brs.ReadByte
-        If SPD_Expower > 99 Then
-            NumericUpDown_SPD_ExPower.Value = SPD_Expower - 128
-        Else : NumericUpDown_SPD_ExPower.Value = SPD_Expower
-        End If
-        brs.BaseStream.Seek(Player.Offsets_SPD_DribbleSpeed, SeekOrigin.Begin)
-        Dim SPD_DribbleSpd As Byte = brs.ReadByte
-        If SPD_DribbleSpd > 99 Then
-            NumericUpDown_SPD_DribbleSpd.Value = SPD_DribbleSpd - 128
-        Else : NumericUpDown_SPD_DribbleSpd.Value = SPD_DribbleSpd
-        End If
-        brs.BaseStream.Seek(Player.Offsets_SPD_TopSpeed, SeekOrigin.Begin)
-        Dim SPD_TopSpd As Byte = brs.ReadByte
-        If SPD_TopSpd > 99 Then
-            NumericUpDown_SPD_TopSpd.Value = SPD_TopSpd - 128
-        Else : NumericUpDown_SPD_TopSpd.Value = SPD_TopSpd
-        End If
-        'Read Power
-        brs.BaseStream.Seek(Player.Offsets_PWR_BodyBalance, SeekOrigin.Begin)
-        Dim PWR_BodyBalance As Byte = brs.ReadByte
-        If PWR_BodyBalance > 99 Then
-            NumericUpDown_PWR_BodyBalance.Value = PWR_BodyBalance - 128
-        Else : NumericUpDown_PWR_BodyBalance.Value = PWR_BodyBalance
-        End If
-        brs.BaseStream.Seek(Player.Offsets_PWR_Stamina, SeekOrigin.Begin)
-        Dim PWR_Stamina As Byte = brs.ReadByte
-        If PWR_Stamina > 99 Then
-            NumericUpDown_PWR_Stamina.Value = PWR_Stamina - 128
-        Else : NumericUpDown_PWR_Stamina.Value = PWR_Stamina
-        End If
-        brs.BaseStream.Seek(Player.Offsets_PWR_KickingPower, SeekOrigin.Begin)
-        Dim PWR_KickingPower As Byte = brs.ReadByte
-        If PWR_KickingPower > 99 Then
-            NumericUpDown_PWR_ShotPower.Value = PWR_KickingPower - 128
-        Else : NumericUpDown_PWR_ShotPower.Value = PWR_KickingPower
-        End If
-        brs.BaseStream.Seek(Player.Offsets_PWR_Jump, SeekOrigin.Begin)
-        Dim PWR_Jump As Byte = brs.ReadByte
-        If PWR_Jump > 99 Then
-            NumericUpDown_PWR_Jump.Value = PWR_Jump - 128
-        Else : NumericUpDown_PWR_Jump.Value = PWR_Jump
-        End If
-        'Read Str
-        brs.BaseStream.Seek(Player.Offsets_STR_Tenacity, SeekOrigin.Begin)
-        Dim STR_Tenacity As Byte = brs.ReadByte
-        If STR_Tenacity > 99 Then
-            NumericUpDown_STR_Tenacity.Value = STR_Tenacity - 128
-        Else : NumericUpDown_STR_Tenacity.Value = STR_Tenacity
-        End If
-        brs.BaseStream.Seek(Player.Offsets_STR_TeamWork, SeekOrigin.Begin)
-        Dim STR_Teamwork As Byte = brs.ReadByte
-        If STR_Teamwork > 99 Then
-            NumericUpDown_STR_TeamWork.Value = STR_Teamwork - 128
-        Else : NumericUpDown_STR_TeamWork.Value = STR_Teamwork
-        End If
-        'Height real value is hex value + 148
-        brs.BaseStream.Seek(Player.Offsets_GRL_Height, SeekOrigin.Begin)
-        ' Height is stored as centimetres minus 148. For example, a byte of 35 shows as 183. The
-        ' control's range of 148 to 205 limits the stored byte to 0 to 57.
-        NumericUpDown_GRL_Height.Value = brs.ReadByte + 148
-        ToolStripStatusLabel1.Text = "'" & My.Settings.opnedfile & "' 成攻打開" 'Set our status to success message
-        ' Tabs, Save and Edit start disabled and are enabled only once a file has loaded to this
-        ' point.
-        TabControl1.Enabled = True
-        SaveBALFileToolStripMenuItem.Enabled = True
-        ToolStripMenuItem1.Enabled = True
-        EditToolStripMenuItem.Enabled = True
-        ' Releases the temp file before it is read again on save.
-        brs.Close() 'Close for security reasons
+        Try
+            'Read Techinque Attributes
+            brs.BaseStream.Seek(Player.Offsets_TEC_Defence, SeekOrigin.Begin)
+            Dim Tec_Defence As Byte = brs.ReadByte
+            If Tec_Defence > 99 Then
+                NumericUpDown_TEC_Defence.Value = Tec_Defence - 128
+            Else : NumericUpDown_TEC_Defence.Value = Tec_Defence
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_HeaderAcc, SeekOrigin.Begin)
+            Dim Tec_HeadAcc As Byte = brs.ReadByte
+            If Tec_HeadAcc > 99 Then
+                NumericUpDown_TEC_HeaderAcc.Value = Tec_HeadAcc - 128
+            Else : NumericUpDown_TEC_HeaderAcc.Value = Tec_HeadAcc
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_DribbleAcc, SeekOrigin.Begin)
+            Dim Tec_DriAcc As Byte = brs.ReadByte
+            If Tec_DriAcc > 99 Then
+                NumericUpDown_TEC_DribbleAcc.Value = Tec_DriAcc - 128
+            Else : NumericUpDown_TEC_DribbleAcc.Value = Tec_DriAcc
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_ShortPassAcc, SeekOrigin.Begin)
+            Dim Tec_ShortPassAcc As Byte = brs.ReadByte
+            If Tec_ShortPassAcc > 99 Then
+                NumericUpDown_TEC_ShortPassAcc.Value = Tec_ShortPassAcc - 128
+            Else : NumericUpDown_TEC_ShortPassAcc.Value = Tec_ShortPassAcc
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_ShortPassSpd, SeekOrigin.Begin)
+            Dim Tec_ShortPassSpd As Byte = brs.ReadByte
+            If Tec_ShortPassSpd > 99 Then
+                NumericUpDown_TEC_ShortPassSpd.Value = Tec_ShortPassSpd - 128
+            Else : NumericUpDown_TEC_ShortPassSpd.Value = Tec_ShortPassSpd
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_LongPassAcc, SeekOrigin.Begin)
+            Dim Tec_LongPassAcc As Byte = brs.ReadByte
+            If Tec_LongPassAcc > 99 Then
+                NumericUpDown_TEC_LongPassAcc.Value = Tec_LongPassAcc - 128
+            Else : NumericUpDown_TEC_LongPassAcc.Value = Tec_LongPassAcc
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_LongPassSpd, SeekOrigin.Begin)
+            Dim Tec_LongPassSpd As Byte = brs.ReadByte
+            If Tec_LongPassSpd > 99 Then
+                NumericUpDown_TEC_LongPassSpd.Value = Tec_LongPassSpd - 128
+            Else : NumericUpDown_TEC_LongPassSpd.Value = Tec_LongPassSpd
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_ShotAcc, SeekOrigin.Begin)
+            Dim Tec_ShotAcc As Byte = brs.ReadByte
+            If Tec_ShotAcc > 99 Then
+                NumericUpDown_TEC_ShotAcc.Value = Tec_ShotAcc - 128
+            Else : NumericUpDown_TEC_ShotAcc.Value = Tec_ShotAcc
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_PlaceKicking, SeekOrigin.Begin)
+            Dim Tec_PlaceKicking As Byte = brs.ReadByte
+            If Tec_PlaceKicking > 99 Then
+                NumericUpDown_TEC_PlaceKicking.Value = Tec_PlaceKicking - 128
+            Else : NumericUpDown_TEC_PlaceKicking.Value = Tec_PlaceKicking
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_Swerve, SeekOrigin.Begin)
+            Dim Tec_Swerve As Byte = brs.ReadByte
+            If Tec_Swerve > 99 Then
+                NumericUpDown_TEC_Swerve.Value = Tec_Swerve - 128
+            Else : NumericUpDown_TEC_Swerve.Value = Tec_Swerve
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_BallControl, SeekOrigin.Begin)
+            Dim Tec_BallCtrl As Byte = brs.ReadByte
+            If Tec_BallCtrl > 99 Then
+                NumericUpDown_TEC_BallCtrl.Value = Tec_BallCtrl - 128
+            Else : NumericUpDown_TEC_BallCtrl.Value = Tec_BallCtrl
+            End If
+            brs.BaseStream.Seek(Player.Offsets_TEC_GKSkills, SeekOrigin.Begin)
+            Dim Tec_GKSkills As Byte = brs.ReadByte
+            If Tec_GKSkills > 99 Then
+                NumericUpDown_TEC_GKSkills.Value = Tec_GKSkills - 128
+            Else : NumericUpDown_TEC_GKSkills.Value = Tec_GKSkills
+            End If
+            'Read Speed
+            brs.BaseStream.Seek(Player.Offsets_SPD_Response, SeekOrigin.Begin)
+            Dim SPD_Respons As Byte = brs.ReadByte
+            If SPD_Respons > 99 Then
+                NumericUpDown_SPD_Respons.Value = SPD_Respons - 128
+            Else : NumericUpDown_SPD_Respons.Value = SPD_Respons
+            End If
+            brs.BaseStream.Seek(Player.Offsets_SPD_Expower, SeekOrigin.Begin)
+            Dim SPD_Expower As Byte = brs.ReadByte
+            If SPD_Expower > 99 Then
+                NumericUpDown_SPD_ExPower.Value = SPD_Expower - 128
+            Else : NumericUpDown_SPD_ExPower.Value = SPD_Expower
+            End If
+            brs.BaseStream.Seek(Player.Offsets_SPD_DribbleSpeed, SeekOrigin.Begin)
+            Dim SPD_DribbleSpd As Byte = brs.ReadByte
+            If SPD_DribbleSpd > 99 Then
+                NumericUpDown_SPD_DribbleSpd.Value = SPD_DribbleSpd - 128
+            Else : NumericUpDown_SPD_DribbleSpd.Value = SPD_DribbleSpd
+            End If
+            brs.BaseStream.Seek(Player.Offsets_SPD_TopSpeed, SeekOrigin.Begin)
+            Dim SPD_TopSpd As Byte = brs.ReadByte
+            If SPD_TopSpd > 99 Then
+                NumericUpDown_SPD_TopSpd.Value = SPD_TopSpd - 128
+            Else : NumericUpDown_SPD_TopSpd.Value = SPD_TopSpd
+            End If
+            'Read Power
+            brs.BaseStream.Seek(Player.Offsets_PWR_BodyBalance, SeekOrigin.Begin)
+            Dim PWR_BodyBalance As Byte = brs.ReadByte
+            If PWR_BodyBalance > 99 Then
+                NumericUpDown_PWR_BodyBalance.Value = PWR_BodyBalance - 128
+            Else : NumericUpDown_PWR_BodyBalance.Value = PWR_BodyBalance
+            End If
+            brs.BaseStream.Seek(Player.Offsets_PWR_Stamina, SeekOrigin.Begin)
+            Dim PWR_Stamina As Byte = brs.ReadByte
+            If PWR_Stamina > 99 Then
+                NumericUpDown_PWR_Stamina.Value = PWR_Stamina - 128
+            Else : NumericUpDown_PWR_Stamina.Value = PWR_Stamina
+            End If
+            brs.BaseStream.Seek(Player.Offsets_PWR_KickingPower, SeekOrigin.Begin)
+            Dim PWR_KickingPower As Byte = brs.ReadByte
+            If PWR_KickingPower > 99 Then
+                NumericUpDown_PWR_ShotPower.Value = PWR_KickingPower - 128
+            Else : NumericUpDown_PWR_ShotPower.Value = PWR_KickingPower
+            End If
+            brs.BaseStream.Seek(Player.Offsets_PWR_Jump, SeekOrigin.Begin)
+            Dim PWR_Jump As Byte = brs.ReadByte
+            If PWR_Jump > 99 Then
+                NumericUpDown_PWR_Jump.Value = PWR_Jump - 128
+            Else : NumericUpDown_PWR_Jump.Value = PWR_Jump
+            End If
+            'Read Str
+            brs.BaseStream.Seek(Player.Offsets_STR_Tenacity, SeekOrigin.Begin)
+            Dim STR_Tenacity As Byte = brs.ReadByte
+            If STR_Tenacity > 99 Then
+                NumericUpDown_STR_Tenacity.Value = STR_Tenacity - 128
+            Else : NumericUpDown_STR_Tenacity.Value = STR_Tenacity
+            End If
+            brs.BaseStream.Seek(Player.Offsets_STR_TeamWork, SeekOrigin.Begin)
+            Dim STR_Teamwork As Byte = brs.ReadByte
+            If STR_Teamwork > 99 Then
+                NumericUpDown_STR_TeamWork.Value = STR_Teamwork - 128
+            Else : NumericUpDown_STR_TeamWork.Value = STR_Teamwork
+            End If
+            'Height real value is hex value + 148
+            brs.BaseStream.Seek(Player.Offsets_GRL_Height, SeekOrigin.Begin)
+            ' Height is stored as centimetres minus 148. For example, a byte of 35 shows as 183. The
+            ' control's range of 148 to 205 limits the stored byte to 0 to 57.
+            NumericUpDown_GRL_Height.Value = brs.ReadByte + 148
+            ToolStripStatusLabel1.Text = "'" & My.Settings.opnedfile & "' 成攻打開" 'Set our status to success message
+            ' Tabs, Save and Edit start disabled and are enabled only once a file has loaded to this
+            ' point.
+            TabControl1.Enabled = True
+            SaveBALFileToolStripMenuItem.Enabled = True
+            ToolStripMenuItem1.Enabled = True
+            EditToolStripMenuItem.Enabled = True
+        Finally
+            ' Releases the temp file before it is read again on save, and also when a value above
+            ' is out of range and raises an error.
+            brs.Close() 'Close for security reasons
+        End Try
     End Sub
 
     ''' <summary>
