@@ -1368,7 +1368,7 @@ Partial Class Form1
         CType(Me.NumericUpDown_GRL_Height, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        ldr.a.load_resources(Me)
+        ResourceLoader.LoadResources(Me)
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
